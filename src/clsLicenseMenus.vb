@@ -56,7 +56,7 @@ Public Class clsLicenseMenus
     End Sub
 
     Public Sub MenuEnableHVAC(HVAC As Boolean)
-
+        Call VentsimMainForm.ventsimMenu.MenuEnableHVAC(HVAC)
     End Sub
 
     Public Sub MenuVentFireDisable()
